@@ -1,0 +1,14 @@
+1;m;Metre;Metro;1
+1;km;Kilometre;Kilómetro;1000
+1;cm;Centimetre;Centímetro;0,01
+1;in;Inch;Pulgada;0,0254
+1;ft;Foot;Pie;0,3048
+2;kg;Kilogram;Kilogramo;1
+2;g;Gram;Gramo;0,001
+2;t;Tonne;Tonelada;1000
+2;lb;Pound;Libra;0,45359237
+3;C;Celsius;Celsius;1
+3;F;Fahrenheit;Fahrenheit;1
+3;K;Kelvin;Kelvin;1
+3;Re;Réaumur;Réaumur;1
+3;Ra;Rankine;Rankine;1

@@ -1,0 +1,3 @@
+1;Length;Longitud
+2;Mass;Masa
+3;Temperature;Temperatura
