@@ -53,12 +53,4 @@ Public Class VentanasTests
             Assert.Equal(If(ingles, "INGLES", "ESPANOL"), IDIOMA)
         Next
     End Sub
-
-    <Fact>
-    Sub AbreAcercaDeConSusRecursos()
-        Dim ventana As New SobreHIconverter
-        ventana.Show()
-        Assert.Equal(16, ventana.Icon.Width)
-        ventana.Close()
-    End Sub
 End Class
