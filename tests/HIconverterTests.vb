@@ -33,7 +33,9 @@ Public Class HIconverterTests
     <Fact>
     Sub NoConvierteUnaCantidadQueNoEsNumero()
         Dim ventana = Arranca("1")
-        Elige(ventana, 0, "dos", 1, 0)
+        Elige(ventana, 0, "2", 1, 0)
+        ventana.ButtonConvertir.PerformClick()
+        ventana.TextBoxCantidad.Text = "dos"
         Assert.Equal({"El valor debe de ser numérico"}, Cerrando(AddressOf ventana.ButtonConvertir.PerformClick))
         Assert.Equal("", ventana.LabelResultado.Text)
         ventana.Close()
@@ -76,17 +78,17 @@ Public Class HIconverterTests
     <Fact>
     Sub AbreAnadirEnLaCategoriaYAcercaDe()
         Dim ventana = Arranca("1")
-        ventana.ComboBoxFamilias.SelectedIndex = 0
+        ventana.ComboBoxFamilias.SelectedIndex = 1
         Dim categoria As String = Nothing
         Assert.Equal({"Anadir"}, Cerrando(AddressOf ventana.ButtonAnadir.PerformClick,
             Sub(f)
                 categoria = CType(f, Anadir).ComboBoxFamilias.Text
                 ' What Anadir's button does on adding a unit.
-                Escribe("conv.hic", UNIDADES & "1;mi;Milla;Milla;1609" & vbCrLf)
+                Escribe("conv.hic", UNIDADES & "2;K;Kelvin;Kelvin;1" & vbCrLf)
                 leeFicheros()
             End Sub))
-        Assert.Equal("Longitud" & vbCrLf, categoria)
-        Assert.Contains("Milla", ventana.ComboBoxDe.Items.Cast(Of String))
+        Assert.Equal("Temperatura" & vbCrLf, categoria)
+        Assert.Contains("Kelvin", ventana.ComboBoxDe.Items.Cast(Of String))
         Assert.Equal({"SobreHIconverter"}, Cerrando(AddressOf ventana.ButtonSobre.PerformClick))
         ventana.Close()
     End Sub
