@@ -49,7 +49,7 @@ Public Class HIconverter
     ''' Lists the units of the chosen category in both unit boxes, by name in the interface language.
     ''' </summary>
     Private Sub rellenarUnidades()
-        Dim k As Integer
+        Dim k As Integer, nombre As String
         IndiceFamiliaSeleccionada = verificaSiExisteFamilia(ComboBoxFamilias.Text)
         nombrefamilia = ComboBoxFamilias.Text
         ComboBoxDe.Items.Clear()
@@ -59,8 +59,9 @@ Public Class HIconverter
         Do While unidadFamilia(k) > 0
             If unidadFamilia(k) = IndiceFamiliaSeleccionada Then
                 unidadesListadas.Add(k)
-                ComboBoxDe.Items.Add(If(IDIOMA = "INGLES", unidadIngles(k), unidadEspanol(k)))
-                ComboBoxA.Items.Add(If(IDIOMA = "INGLES", unidadIngles(k), unidadEspanol(k)))
+                nombre = If(IDIOMA = "INGLES", unidadIngles(k), unidadEspanol(k))
+                ComboBoxDe.Items.Add(nombre)
+                ComboBoxA.Items.Add(nombre)
             End If
             k = k + 1
         Loop
