@@ -232,8 +232,9 @@ Public Class Anadir
 
     Private Sub TablaUd_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TablaUd.SelectionChanged
 
-        ' Shows the symbol of the selected reference unit beside the equivalence box.
-        Label4.Text = TablaUd.Rows(TablaUd.CurrentRow.Index).Cells(1).Value
+        ' Shows the symbol of the selected reference unit beside the equivalence box. While the
+        ' rows are being cleared there is no current row.
+        If TablaUd.CurrentRow IsNot Nothing Then Label4.Text = TablaUd.Rows(TablaUd.CurrentRow.Index).Cells(1).Value
 
     End Sub
 
