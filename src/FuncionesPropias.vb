@@ -24,18 +24,21 @@ Module FuncionesPropias
         If File.Exists(fichero) Then
             lector = New StreamReader(fichero, System.Text.Encoding.GetEncoding(1252))
             linea = ""
-            While lector.Peek <> -1
-                numLinea = numLinea + 1
-                ' The appended newline stays on the last field, so famEspanol and unidadFactor end
-                ' in CR LF.
-                linea = lector.ReadLine & vbNewLine
-                ' A line with fewer fields than read below throws IndexOutOfRangeException.
-                Dim arrLineaSeparada() = Split(linea, ";")
-                famIndice(numLinea) = arrLineaSeparada(0)
-                famIngles(numLinea) = arrLineaSeparada(1)
-                famEspanol(numLinea) = arrLineaSeparada(2)
-            End While
-            lector.Close()
+            Try
+                While lector.Peek <> -1
+                    numLinea = numLinea + 1
+                    ' The appended newline stays on the last field, so famEspanol and unidadFactor end
+                    ' in CR LF.
+                    linea = lector.ReadLine & vbNewLine
+                    ' A line with fewer fields than read below throws IndexOutOfRangeException.
+                    Dim arrLineaSeparada() = Split(linea, ";")
+                    famIndice(numLinea) = arrLineaSeparada(0)
+                    famIngles(numLinea) = arrLineaSeparada(1)
+                    famEspanol(numLinea) = arrLineaSeparada(2)
+                End While
+            Finally
+                lector.Close()
+            End Try
         Else
             MsgBox("El fichero no existe")
         End If
@@ -48,17 +51,20 @@ Module FuncionesPropias
         If File.Exists(fichero) Then
             lector = New StreamReader(fichero, System.Text.Encoding.GetEncoding(1252))
             linea = ""
-            While lector.Peek <> -1
-                numLinea = numLinea + 1
-                linea = lector.ReadLine & vbNewLine
-                Dim arrLineaSeparada() = Split(linea, ";")
-                unidadFamilia(numLinea) = arrLineaSeparada(0)
-                unidadSimbolo(numLinea) = arrLineaSeparada(1)
-                unidadIngles(numLinea) = arrLineaSeparada(2)
-                unidadEspanol(numLinea) = arrLineaSeparada(3)
-                unidadFactor(numLinea) = arrLineaSeparada(4)
-            End While
-            lector.Close()
+            Try
+                While lector.Peek <> -1
+                    numLinea = numLinea + 1
+                    linea = lector.ReadLine & vbNewLine
+                    Dim arrLineaSeparada() = Split(linea, ";")
+                    unidadFamilia(numLinea) = arrLineaSeparada(0)
+                    unidadSimbolo(numLinea) = arrLineaSeparada(1)
+                    unidadIngles(numLinea) = arrLineaSeparada(2)
+                    unidadEspanol(numLinea) = arrLineaSeparada(3)
+                    unidadFactor(numLinea) = arrLineaSeparada(4)
+                End While
+            Finally
+                lector.Close()
+            End Try
         Else
             MsgBox("El fichero no existe")
         End If
