@@ -17,7 +17,7 @@ Public Class Anadir
             k = k + 1
         Loop
         k = 1
-        Do While unidadFamilia(k) > 0
+        Do While k <= UBound(unidadFamilia) AndAlso unidadFamilia(k) > 0
             If unidadFamilia(k) = IndiceFamiliaSeleccionada Then TablaUd.Rows.Add(unidadFamilia(k), unidadSimbolo(k), unidadIngles(k), unidadEspanol(k), unidadFactor(k))
             k = k + 1
         Loop
@@ -106,7 +106,7 @@ Public Class Anadir
             k = k + 1
         Loop
         k = 1
-        Do While unidadFamilia(k) > 0
+        Do While k <= UBound(unidadFamilia) AndAlso unidadFamilia(k) > 0
             If unidadFamilia(k) = indiceFamiliaAanadir Then TablaUd.Rows.Add(unidadFamilia(k), unidadSimbolo(k), unidadIngles(k), unidadEspanol(k), unidadFactor(k))
             k = k + 1
         Loop

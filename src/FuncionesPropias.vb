@@ -74,8 +74,8 @@ Module FuncionesPropias
         Dim i As Integer
         verificaSiExisteUnidad = "no"
         i = 1
-        ' Stops at the first empty symbol, so a full 200-row table runs past the array end.
-        While unidadSimbolo(i) > ""
+        ' Stops at the first empty symbol, or at the array end when the table is full.
+        While i <= UBound(unidadSimbolo) AndAlso unidadSimbolo(i) > ""
             If unidadSimbolo(i) = simbolo And indicefamiliaaanadir = CInt(unidadFamilia(i)) Then
                 verificaSiExisteUnidad = "si"
             End If

@@ -56,7 +56,7 @@ Public Class HIconverter
         ComboBoxA.Items.Clear()
         unidadesListadas.Clear()
         k = 1
-        Do While unidadFamilia(k) > 0
+        Do While k <= UBound(unidadFamilia) AndAlso unidadFamilia(k) > 0
             If unidadFamilia(k) = IndiceFamiliaSeleccionada Then
                 unidadesListadas.Add(k)
                 nombre = If(IDIOMA = "INGLES", unidadIngles(k), unidadEspanol(k))
