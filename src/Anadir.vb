@@ -33,7 +33,7 @@ Public Class Anadir
 
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelCategoria.Click
+    Private Sub LabelCategoria_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelCategoria.Click
 
     End Sub
 
