@@ -87,8 +87,8 @@ Public Class Anadir
     Private Sub ComboBoxFamilias_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxFamilias.LostFocus
         If verificaSiExisteFamilia(ComboBoxFamilias.Text) = 0 And ComboBoxFamilias.Text <> "" Then
             Select Case IDIOMA
-                Case "ESPANOL" : MsgBox("La categoría " & ComboBoxFamilias.Text & " no existe. Deberá de introducirla previamente desde la pantalla principal", 0, "HI-Converter")
-                Case "INGLES" : MsgBox("The category " & ComboBoxFamilias.Text & "does not exists. Please enter the category first from the main window", 0, "HI-Converter")
+                Case "ESPANOL" : MsgBox("La categoría " & ComboBoxFamilias.Text & " no existe. Deberá de introducirla previamente desde la pantalla principal", MsgBoxStyle.OkOnly, "HI-Converter")
+                Case "INGLES" : MsgBox("The category " & ComboBoxFamilias.Text & "does not exists. Please enter the category first from the main window", MsgBoxStyle.OkOnly, "HI-Converter")
             End Select
             ComboBoxFamilias.Text = ""
             TablaUd.Rows.Clear()
@@ -115,21 +115,21 @@ Public Class Anadir
         If TablaUd.Rows.Count = 0 Then
             Label4.Text = Simbolo.Text
             TextBox1.Text = 1
-            TextBox1.ReadOnly = 1
-            Label4.Visible = 0
+            TextBox1.ReadOnly = True
+            Label4.Visible = False
             LabelEquivaleA.Visible = False
             TextBox1.Visible = False
         Else
-            TextBox1.ReadOnly = 0
-            Label4.Visible = 1
-            LabelEquivaleA.Visible = 1
+            TextBox1.ReadOnly = False
+            Label4.Visible = True
+            LabelEquivaleA.Visible = True
             TextBox1.Visible = True
         End If
 
         If ComboBoxFamilias.Text <> "" And ComboBoxFamilias.Text <> " " Then
-            TextBox1.Enabled = 1
+            TextBox1.Enabled = True
         Else
-            TextBox1.Enabled = 0
+            TextBox1.Enabled = False
         End If
     End Sub
  
@@ -143,8 +143,8 @@ Public Class Anadir
         Dim nombreunidad As String, nombreunidadINGLES As String
         If Not (IsNumeric(TextBox1.Text)) Then
             Select Case IDIOMA
-                Case "ESPANOL" : MsgBox("El valor debe de ser numérico", 0, "HI-Converter")
-                Case "INGLES" : MsgBox("Enter a numeric values only", 0, "HI-Converter")
+                Case "ESPANOL" : MsgBox("El valor debe de ser numérico", MsgBoxStyle.OkOnly, "HI-Converter")
+                Case "INGLES" : MsgBox("Enter a numeric values only", MsgBoxStyle.OkOnly, "HI-Converter")
             End Select
             Exit Sub
         End If
@@ -159,8 +159,8 @@ Public Class Anadir
         If verificaSiExisteUnidad(Simbolo.Text, x) = "no" Then
             If vacio = "True" Or vacio2 = "True" Then
                 Select Case IDIOMA
-                    Case "ESPANOL" : MsgBox("Por favor, introduzca todos los datos", 0, "HI-Converter")
-                    Case "INGLES" : MsgBox("Please complete all the fields", 0, "HI-Converter")
+                    Case "ESPANOL" : MsgBox("Por favor, introduzca todos los datos", MsgBoxStyle.OkOnly, "HI-Converter")
+                    Case "INGLES" : MsgBox("Please complete all the fields", MsgBoxStyle.OkOnly, "HI-Converter")
                 End Select
                 Exit Sub
             End If
@@ -189,8 +189,8 @@ Public Class Anadir
             w.Close()
 
             Select Case IDIOMA
-                Case "ESPANOL" : MsgBox("Nueva unidad añadida.", 0, "HI-Calculator")
-                Case "INGLES" : MsgBox("New unit added.", 0, "HI-Calculator")
+                Case "ESPANOL" : MsgBox("Nueva unidad añadida.", MsgBoxStyle.OkOnly, "HI-Calculator")
+                Case "INGLES" : MsgBox("New unit added.", MsgBoxStyle.OkOnly, "HI-Calculator")
             End Select
             TextBoxNombreUd.Text = ""
             Simbolo.Text = ""
@@ -202,21 +202,21 @@ Public Class Anadir
         Else
 
             Select Case IDIOMA
-                Case "ESPANOL" : MsgBox("Ya existe una unidad registrada con esa abreviatura para esta categoría. No se registrará otra vez", 0, "HI-Calculator")
-                Case "INGLES" : MsgBox("A unit with the same symbol for the same category already exists. It will not be added again", 0, "HI-Calculator")
+                Case "ESPANOL" : MsgBox("Ya existe una unidad registrada con esa abreviatura para esta categoría. No se registrará otra vez", MsgBoxStyle.OkOnly, "HI-Calculator")
+                Case "INGLES" : MsgBox("A unit with the same symbol for the same category already exists. It will not be added again", MsgBoxStyle.OkOnly, "HI-Calculator")
             End Select
         End If
         If TablaUd.Rows.Count = 0 Then
             Label4.Text = Simbolo.Text
             TextBox1.Text = 1
-            TextBox1.ReadOnly = 1
-            Label4.Visible = 0
+            TextBox1.ReadOnly = True
+            Label4.Visible = False
             LabelEquivaleA.Visible = False
             TextBox1.Visible = False
         Else
-            TextBox1.ReadOnly = 0
-            Label4.Visible = 1
-            LabelEquivaleA.Visible = 1
+            TextBox1.ReadOnly = False
+            Label4.Visible = True
+            LabelEquivaleA.Visible = True
             TextBox1.Visible = True
         End If
 
@@ -245,12 +245,12 @@ Public Class Anadir
     End Sub
 
     Private Sub Simbolo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Simbolo.KeyPress
-        If Text > "" Then ComboBoxFamilias.Enabled = 1 Else ComboBoxFamilias.Enabled = 0 : Stop
+        If Text > "" Then ComboBoxFamilias.Enabled = True Else ComboBoxFamilias.Enabled = False : Stop
 
     End Sub
 
     Private Sub Simbolo_MarginChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Simbolo.MarginChanged
-        If Text <= "" Then ComboBoxFamilias.Enabled = 0
+        If Text <= "" Then ComboBoxFamilias.Enabled = False
     End Sub
 
     Private Sub Simbolo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Simbolo.TextChanged
@@ -279,7 +279,7 @@ Public Class Anadir
 
         ' A typed period is turned into a comma. Backspace passes through unfiltered.
         If CStr(e.KeyChar) = "." Then e.KeyChar = ","
-        If e.KeyChar <> ChrW(8) Then
+        If e.KeyChar <> ControlChars.Back Then
             If Char.IsNumber(e.KeyChar) Or CStr(e.KeyChar) = "," Or CStr(e.KeyChar) = "-" Or CStr(e.KeyChar) = "e" Or CStr(e.KeyChar) = "E" Then
             Else
                 e.Handled = True

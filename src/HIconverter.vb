@@ -75,8 +75,8 @@ Public Class HIconverter
         Dim de As Integer, a As Integer, cantidad As Double
         If Not (IsNumeric(TextBoxCantidad.Text)) Then
             Select Case IDIOMA
-                Case "ESPANOL" : MsgBox("El valor debe de ser numérico", 0, "HI-Converter")
-                Case "INGLES" : MsgBox("Enter a numeric values only", 0, "HI-Converter")
+                Case "ESPANOL" : MsgBox("El valor debe de ser numérico", MsgBoxStyle.OkOnly, "HI-Converter")
+                Case "INGLES" : MsgBox("Enter a numeric values only", MsgBoxStyle.OkOnly, "HI-Converter")
             End Select
             LabelResultado.Text = ""
             Exit Sub
@@ -100,15 +100,15 @@ Public Class HIconverter
         Dim w As StreamWriter, nombre As String = TextBoxNuevaCategoria.Text
         If nombre = "" Then
             Select Case IDIOMA
-                Case "ESPANOL" : MsgBox("Por favor, introduzca todos los datos", 0, "HI-Converter")
-                Case "INGLES" : MsgBox("Please complete all the fields", 0, "HI-Converter")
+                Case "ESPANOL" : MsgBox("Por favor, introduzca todos los datos", MsgBoxStyle.OkOnly, "HI-Converter")
+                Case "INGLES" : MsgBox("Please complete all the fields", MsgBoxStyle.OkOnly, "HI-Converter")
             End Select
             Exit Sub
         End If
         If verificaSiExisteFamilia(nombre) > 0 Then
             Select Case IDIOMA
-                Case "ESPANOL" : MsgBox("La categoría " & nombre & " ya existe", 0, "HI-Converter")
-                Case "INGLES" : MsgBox("The category " & nombre & " already exists", 0, "HI-Converter")
+                Case "ESPANOL" : MsgBox("La categoría " & nombre & " ya existe", MsgBoxStyle.OkOnly, "HI-Converter")
+                Case "INGLES" : MsgBox("The category " & nombre & " already exists", MsgBoxStyle.OkOnly, "HI-Converter")
             End Select
             Exit Sub
         End If
