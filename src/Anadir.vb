@@ -278,9 +278,9 @@ Public Class Anadir
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
 
         ' A typed period is turned into a comma. Backspace passes through unfiltered.
-        If CStr(e.KeyChar) = "." Then e.KeyChar = ","
+        If e.KeyChar = "." Then e.KeyChar = ","
         If e.KeyChar <> ControlChars.Back Then
-            If Char.IsNumber(e.KeyChar) Or CStr(e.KeyChar) = "," Or CStr(e.KeyChar) = "-" Or CStr(e.KeyChar) = "e" Or CStr(e.KeyChar) = "E" Then
+            If Char.IsNumber(e.KeyChar) Or e.KeyChar = "," Or e.KeyChar = "-" Or e.KeyChar = "e" Or e.KeyChar = "E" Then
             Else
                 e.Handled = True
             End If
