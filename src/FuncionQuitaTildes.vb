@@ -18,9 +18,6 @@ Module FuncionQuitaTildes
         Dim expresionRegular As Regex = New Regex("[^a-zA-Z0-9/ ]")
 
 
-        Dim reemplazo = expresionRegular.Replace(original, "")
-
-
-        Return reemplazo
+        Return expresionRegular.Replace(original, "")
     End Function
 End Module
