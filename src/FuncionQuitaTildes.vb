@@ -10,14 +10,14 @@ Module FuncionQuitaTildes
     '         cuyo caso se devolverá el original.
     ' @return Cadena sin tildes
     '
-    Public Function QuitaTildes(textooriginal As String) As String
+    Public Function QuitaTildes(original As String) As String
 
         ' FormD splits a letter such as "é" into "e" plus a combining mark, which the pattern
         ' strips with punctuation and non-ASCII letters.
-        Dim original = textooriginal.Normalize(NormalizationForm.FormD)
+        Dim descompuesto = original.Normalize(NormalizationForm.FormD)
         Dim expresionRegular As Regex = New Regex("[^a-zA-Z0-9/ ]")
 
 
-        Return expresionRegular.Replace(original, "")
+        Return expresionRegular.Replace(descompuesto, "")
     End Function
 End Module
