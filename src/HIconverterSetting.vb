@@ -4,10 +4,9 @@ Public Class HIconverterSetting
     ''' Overwrites settings.hic beside the program with one line: 1 for Spanish, 2 for English.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim miPath, miRuta As String
-        miPath = Application.StartupPath
+        Dim miRuta As String
 
-        miRuta = miPath & "\settings.hic"
+        miRuta = Application.StartupPath & "\settings.hic"
 
         Dim escribo As New System.IO.StreamWriter(miRuta, False)
 
